@@ -6,12 +6,6 @@ Partial Public Class Form1
 #Region " Windows Forms Designer "
 
     ''' <summary>
-    ''' Sends text to the named avatar with a timeout. The Boolean result tells whether the send
-    ''' succeeded.
-    ''' </summary>
-    Private Declare Function DapiESP Lib "vzdapiold.dll" (ByVal Avatar As String, ByVal txt As String, ByVal Timeout As Integer) As Boolean
-
-    ''' <summary>
     ''' Reads five two-character reel numbers at fixed 1-based positions, one every five characters.
     ''' Reel 1 comes from characters 4-5, reel 2 from 9-10, and so on up to reel 5 from 24-25. A
     ''' code shorter than 25 characters leaves the later reels with short or empty text.

@@ -230,6 +230,11 @@ Partial Public Class Form1
     ''' Starts False on every launch, as the field is not saved between runs.
     ''' </summary>
     Private FirstSpin As Boolean = False 'Denote if this is the first spin
+    ''' <summary>
+    ''' Start and end times of the 300 ms hold of the WTG (t0, t1), Good Luck (t2, t3) and TY for
+    ''' Hosting (t4, t5) buttons.
+    ''' </summary>
+    Private t0, t1, t2, t3, t4, t5 As DateTime
 
 #End Region
 
