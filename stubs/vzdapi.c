@@ -66,7 +66,13 @@ static int list_count(const char *list)
     return n;
 }
 
-static int append_line(const char *prefix, const char *name, const char *text)
+/*
+ * Mono copies a VB string argument back from its buffer by the string's length in characters,
+ * which cuts a UTF-8 text with non-ASCII characters inside a character and fails the call. Once
+ * the line is written, such characters in the text's buffer are turned into '?' so that the copy
+ * decodes; the cards pass the text of every call as a temporary string, which is then dropped.
+ */
+static int append_line(const char *prefix, const char *name, char *text)
 {
     if (!client_running())
         return 0;
@@ -75,6 +81,9 @@ static int append_line(const char *prefix, const char *name, const char *text)
         return 0;
     fprintf(chat, "%s%s: %s\r\n", prefix, name, text);
     fclose(chat);
+    for (char *c = text; *c; c++)
+        if ((unsigned char)*c >= 0x80)
+            *c = '?';
     return 1;
 }
 
@@ -112,7 +121,7 @@ char *DapiGetText(const char *buffer, int length, int timeout)
     return text;
 }
 
-int DapiSpeak(const char *text, int timeout)
+int DapiSpeak(char *text, int timeout)
 {
     (void)timeout;
     const char *avatars = setting("VZ_AVATARS");
@@ -123,7 +132,7 @@ int DapiSpeak(const char *text, int timeout)
     return append_line("", avatar, text);
 }
 
-int DapiESP(const char *avatar, const char *text, int timeout)
+int DapiESP(const char *avatar, char *text, int timeout)
 {
     (void)timeout;
     return append_line("ESP to ", avatar, text);
