@@ -599,6 +599,292 @@ namespace PokerSlotsCardBRILEVIO
                 }
             }
         }
+        internal virtual PictureBox Reel4
+        {
+            get
+            {
+                return this._Reel4;
+            }
+
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                if (this._Reel4 != null)
+                {
+                    this._Reel4.Click -= new EventHandler(this.Reel4_Click);
+                }
+
+                this._Reel4 = value;
+                if (this._Reel4 != null)
+                {
+                    this._Reel4.Click += new EventHandler(this.Reel4_Click);
+                }
+            }
+        }
+        internal virtual PictureBox Reel5
+        {
+            get
+            {
+                return this._Reel5;
+            }
+
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                if (this._Reel5 != null)
+                {
+                    this._Reel5.Click -= new EventHandler(this.Reel5_Click);
+                }
+
+                this._Reel5 = value;
+                if (this._Reel5 != null)
+                {
+                    this._Reel5.Click += new EventHandler(this.Reel5_Click);
+                }
+            }
+        }
+        internal virtual Label Label_Reel4
+        {
+            get
+            {
+                return this._Label_Reel4;
+            }
+
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                if (this._Label_Reel4 != null)
+                {
+                    this._Label_Reel4.Click -= new EventHandler(this.Label_Reel4_Click);
+                }
+
+                this._Label_Reel4 = value;
+                if (this._Label_Reel4 != null)
+                {
+                    this._Label_Reel4.Click += new EventHandler(this.Label_Reel4_Click);
+                }
+            }
+        }
+        internal virtual Label Label_Reel5
+        {
+            get
+            {
+                return this._Label_Reel5;
+            }
+
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                if (this._Label_Reel5 != null)
+                {
+                    this._Label_Reel5.Click -= new EventHandler(this.Label_Reel5_Click);
+                }
+
+                this._Label_Reel5 = value;
+                if (this._Label_Reel5 != null)
+                {
+                    this._Label_Reel5.Click += new EventHandler(this.Label_Reel5_Click);
+                }
+            }
+        }
+        internal virtual Label Label1
+        {
+            get
+            {
+                return this._Label1;
+            }
+
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                if (this._Label1 != null)
+                {
+                    this._Label1.Click -= new EventHandler(this.Label1_Click);
+                }
+
+                this._Label1 = value;
+                if (this._Label1 != null)
+                {
+                    this._Label1.Click += new EventHandler(this.Label1_Click);
+                }
+            }
+        }
+        internal virtual Label Label2
+        {
+            get
+            {
+                return this._Label2;
+            }
+
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                if (this._Label2 != null)
+                {
+                    this._Label2.Click -= new EventHandler(this.Label2_Click);
+                }
+
+                this._Label2 = value;
+                if (this._Label2 != null)
+                {
+                    this._Label2.Click += new EventHandler(this.Label2_Click);
+                }
+            }
+        }
+        internal virtual Label Label3
+        {
+            get
+            {
+                return this._Label3;
+            }
+
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                if (this._Label3 != null)
+                {
+                    this._Label3.Click -= new EventHandler(this.Label3_Click);
+                }
+
+                this._Label3 = value;
+                if (this._Label3 != null)
+                {
+                    this._Label3.Click += new EventHandler(this.Label3_Click);
+                }
+            }
+        }
+        internal virtual Label Label4
+        {
+            get
+            {
+                return this._Label4;
+            }
+
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                if (this._Label4 != null)
+                {
+                    this._Label4.Click -= new EventHandler(this.Label4_Click);
+                }
+
+                this._Label4 = value;
+                if (this._Label4 != null)
+                {
+                    this._Label4.Click += new EventHandler(this.Label4_Click);
+                }
+            }
+        }
+        internal virtual Label Label5
+        {
+            get
+            {
+                return this._Label5;
+            }
+
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                if (this._Label5 != null)
+                {
+                    this._Label5.Click -= new EventHandler(this.Label5_Click);
+                }
+
+                this._Label5 = value;
+                if (this._Label5 != null)
+                {
+                    this._Label5.Click += new EventHandler(this.Label5_Click);
+                }
+            }
+        }
+        internal virtual MenuItem MI_ViewPayouts
+        {
+            get
+            {
+                return this._MI_ViewPayouts;
+            }
+
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                if (this._MI_ViewPayouts != null)
+                {
+                    this._MI_ViewPayouts.Click -= new EventHandler(this.MI_ViewPayouts_Click);
+                }
+
+                this._MI_ViewPayouts = value;
+                if (this._MI_ViewPayouts != null)
+                {
+                    this._MI_ViewPayouts.Click += new EventHandler(this.MI_ViewPayouts_Click);
+                }
+            }
+        }
+        internal virtual MenuItem MI_AlwaysOnTop
+        {
+            get
+            {
+                return this._MI_AlwaysOnTop;
+            }
+
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                if (this._MI_AlwaysOnTop != null)
+                {
+                    this._MI_AlwaysOnTop.Click -= new EventHandler(this.MI_AlwaysOnTop_Click);
+                }
+
+                this._MI_AlwaysOnTop = value;
+                if (this._MI_AlwaysOnTop != null)
+                {
+                    this._MI_AlwaysOnTop.Click += new EventHandler(this.MI_AlwaysOnTop_Click);
+                }
+            }
+        }
+        internal virtual MenuItem MI_ReSet
+        {
+            get
+            {
+                return this._MI_ReSet;
+            }
+
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                if (this._MI_ReSet != null)
+                {
+                    this._MI_ReSet.Click -= new EventHandler(this.MI_ReSet_Click);
+                }
+
+                this._MI_ReSet = value;
+                if (this._MI_ReSet != null)
+                {
+                    this._MI_ReSet.Click += new EventHandler(this.MI_ReSet_Click);
+                }
+            }
+        }
+        internal virtual MenuItem MI_Exit
+        {
+            get
+            {
+                return this._MI_Exit;
+            }
+
+            [MethodImpl(MethodImplOptions.Synchronized)]
+            set
+            {
+                if (this._MI_Exit != null)
+                {
+                    this._MI_Exit.Click -= new EventHandler(this.MI_Exit_Click);
+                }
+
+                this._MI_Exit = value;
+                if (this._MI_Exit != null)
+                {
+                    this._MI_Exit.Click += new EventHandler(this.MI_Exit_Click);
+                }
+            }
+        }
 
         /// <summary>
         /// Filled elsewhere; until then every element is null.
