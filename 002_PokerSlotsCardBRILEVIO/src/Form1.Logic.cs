@@ -45,15 +45,19 @@ namespace PokerSlotsCardBRILEVIO
             this.Time1 = DateAndTime.Now;
             string txt = "WTG ´";
             Form1.DapiSpeak(ref txt, 5000);
-            this.Time2 = DateAndTime.Now;
-            TimeSpan duration1 = this.Time2.Subtract(this.Time1);
-            // This waits on the UI thread; the button stays disabled until it ends.
-            while (duration1.TotalMilliseconds < 300.0)
-            {
-                this.Time2 = DateAndTime.Now;
-                duration1 = this.Time2.Subtract(this.Time1);
-            }
+            Form1.WaitOut(this.Time1, ref this.Time2);
             this.Button_WTG.Enabled = true;
+        }
+
+        /// <summary>
+        /// Waits on the UI thread until 300 ms have passed since start, so the button stays
+        /// disabled until then; now is left at the last time read.
+        /// </summary>
+        private static void WaitOut(DateTime start, ref DateTime now)
+        {
+            now = DateAndTime.Now;
+            while (now.Subtract(start).TotalMilliseconds < 300.0)
+                now = DateAndTime.Now;
         }
 
         private void Button_GoodLuck_Click(object sender, EventArgs e)
@@ -62,13 +66,7 @@ namespace PokerSlotsCardBRILEVIO
             this.Time3 = DateAndTime.Now;
             string txt = "Good Luck Everyone ´";
             Form1.DapiSpeak(ref txt, 5000);
-            this.Time4 = DateAndTime.Now;
-            TimeSpan duration1 = this.Time4.Subtract(this.Time3);
-            while (duration1.TotalMilliseconds < 300.0)
-            {
-                this.Time4 = DateAndTime.Now;
-                duration1 = this.Time4.Subtract(this.Time3);
-            }
+            Form1.WaitOut(this.Time3, ref this.Time4);
             this.Button_GoodLuck.Enabled = true;
         }
 
@@ -95,13 +93,7 @@ namespace PokerSlotsCardBRILEVIO
                     string txt = "Thank you for hosting ·";
                     Form1.DapiESP(ref avatar, ref txt, 5000);
                 }
-                this.Time6 = DateAndTime.Now;
-                TimeSpan duration1 = this.Time6.Subtract(this.Time5);
-                while (duration1.TotalMilliseconds < 300.0)
-                {
-                    this.Time6 = DateAndTime.Now;
-                    duration1 = this.Time6.Subtract(this.Time5);
-                }
+                Form1.WaitOut(this.Time5, ref this.Time6);
             }
             this.Button_TYforHosting.Enabled = true;
         }
@@ -118,8 +110,7 @@ namespace PokerSlotsCardBRILEVIO
 
             // The chat text is read once with a 1500 ms timeout; everything below searches this
             // copy only.
-            string buffer = new string('\0', 32678);
-            this.RTB_Temp.Text = Form1.DapiGetText(ref buffer, buffer.Length, 1500);
+            this.ReadChat(1500);
             // Five characters or fewer is treated as a timeout.
             if (this.RTB_Temp.TextLength <= 5)
             {
@@ -188,6 +179,15 @@ namespace PokerSlotsCardBRILEVIO
         }
 
         /// <summary>
+        /// Copies the chat text into RTB_Temp, which the spin and register code search.
+        /// </summary>
+        private void ReadChat(int timeout)
+        {
+            string buffer = new string('\0', 32678);
+            this.RTB_Temp.Text = Form1.DapiGetText(ref buffer, buffer.Length, timeout);
+        }
+
+        /// <summary>
         /// Keeps only the ASCII digits, e.g. "1,250 cr" gives 1250; with no digits it returns 0.
         /// </summary>
         private int MakeNumber(string code)
@@ -221,9 +221,8 @@ namespace PokerSlotsCardBRILEVIO
         {
             this.Button_StartSpin.Enabled = false;
             this.RTB_Temp.Clear();
-            string buffer = new string('\0', 32678);
             // 5000 ms timeout; StartSpins searches only this copy.
-            this.RTB_Temp.Text = Form1.DapiGetText(ref buffer, buffer.Length, 5000);
+            this.ReadChat(5000);
             this.StartSpins();
             this.Button_StartSpin.Enabled = true;
         }
@@ -232,8 +231,7 @@ namespace PokerSlotsCardBRILEVIO
         {
             this.Button_FinalSpin.Enabled = false;
             this.RTB_Temp.Clear();
-            string buffer = new string('\0', 32678);
-            this.RTB_Temp.Text = Form1.DapiGetText(ref buffer, buffer.Length, 5000);
+            this.ReadChat(5000);
             this.FinalSpins();
             this.Button_FinalSpin.Enabled = true;
         }
@@ -386,8 +384,8 @@ namespace PokerSlotsCardBRILEVIO
         /// </summary>
         private void NormalSpins(string SpinCode)
         {
-            PictureBox[] reels = new PictureBox[] { this.Reel1, this.Reel2, this.Reel3, this.Reel4, this.Reel5 };
-            Label[] names = new Label[] { this.Label1, this.Label2, this.Label3, this.Label4, this.Label5 };
+            PictureBox[] reels = this.Reels();
+            Label[] names = this.CardNames();
             int[] results = new int[5];
             // An index outside SpinIcons throws here, before any caption or hold label is updated.
             for (int n = 0; n < 5; n++)
@@ -399,6 +397,16 @@ namespace PokerSlotsCardBRILEVIO
                 names[n].Text = this.Returnitem(results[n]);
             foreach (Label hold in this.HoldLabels())
                 Form1.SetHold(hold, false);
+        }
+
+        private PictureBox[] Reels()
+        {
+            return new PictureBox[] { this.Reel1, this.Reel2, this.Reel3, this.Reel4, this.Reel5 };
+        }
+
+        private Label[] CardNames()
+        {
+            return new Label[] { this.Label1, this.Label2, this.Label3, this.Label4, this.Label5 };
         }
 
         private Label[] HoldLabels()
@@ -527,11 +535,11 @@ namespace PokerSlotsCardBRILEVIO
             this.TB_HostName.SendToBack();
             this.Button_Register.Visible = true;
             this._TB_Points.Text = "0";
-            foreach (PictureBox reel in new PictureBox[] { this.Reel1, this.Reel2, this.Reel3, this.Reel4, this.Reel5 })
+            foreach (PictureBox reel in this.Reels())
                 reel.Image = this._PB_Blank.Image;
             foreach (Label hold in this.HoldLabels())
                 Form1.SetHold(hold, false);
-            foreach (Label name in new Label[] { this.Label1, this.Label2, this.Label3, this.Label4, this.Label5 })
+            foreach (Label name in this.CardNames())
                 name.Text = "";
             // Clearing FirstSpin blocks new holds until it is set again.
             this.FirstSpin = false;
