@@ -330,7 +330,7 @@ Partial Public Class Form1
                         End If
                     Loop
                     'Now find last Host name on the list before you hosted
-                    instrreply3 = InStr(temp, RTB_Temp.Text, ": ") 'find first :
+                    instrreply3 = InStr(temp + 1, RTB_Temp.Text, ": ") 'find first :
                     ' The host name runs from after that line feed up to the first ": ", e.g. a
                     ' line feed at 40 and ": " at 45 give the 4 characters at 41 to 44.
                     TB_HostName.Text = Mid(RTB_Temp.Text, temp + 1, instrreply3 - temp - 1)
@@ -347,7 +347,7 @@ Partial Public Class Form1
                     ' The credit reply is searched in the text read before "Register me!" was
                     ' sent, so only a reply already in the log is found; when none is there
                     ' TB_Points keeps its old value.
-                    instrreply = InStr(temp, RTB_Temp.Text, Chr(10) & TB_HostName.Text & ": The pokermachine is programmed for free games! Click 'Free Game' to activate your Free-Game-Mode! Amount of credits you get: ") 'finds the host's free game reply with the credits
+                    instrreply = InStr(temp + 1, RTB_Temp.Text, Chr(10) & TB_HostName.Text & ": The pokermachine is programmed for free games! Click 'Free Game' to activate your Free-Game-Mode! Amount of credits you get: ") 'finds the host's free game reply with the credits
                     If instrreply > 0 Then
                         temp = InStr(instrreply, RTB_Temp.Text, "credits you get: ")
                         ' 17 is the length of "credits you get: "; the credits run from there to

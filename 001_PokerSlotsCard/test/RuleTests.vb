@@ -45,6 +45,16 @@ Public Class RuleTests
     End Sub
 
     <Fact>
+    Public Sub RegisterTakesADealerLineThatOpensTheTranscript()
+        Using card = ChatRoom.Open("Dealer: Your dealer is Dealer" & vbCrLf & JobTests.Credits & vbCrLf)
+            card.Button_Register.PerformClick()
+            Assert.Equal("Dealer", card.TB_HostName.Text)
+            Assert.Equal("ESP to Dealer: Register me!", ChatRoom.Transcript().Last())
+            Assert.Equal("500", card.TB_Points.Text.Trim())
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub SpinsNeedAWholeTwentyFiveCharacterField()
         Using card = JobTests.Registered()
             Assert.Equal({"Error, No First Spins Found"}, ChatRoom.Answering(DialogResult.OK, Sub() card.Button_StartSpin.PerformClick()))

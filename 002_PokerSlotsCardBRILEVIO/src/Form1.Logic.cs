@@ -144,7 +144,7 @@ namespace PokerSlotsCardBRILEVIO
                         temp = instrreply3;
                 }
                 // The host name runs from after that line feed up to the first ": ".
-                instrreply3 = Strings.InStr(temp, this.RTB_Temp.Text, ": ");
+                instrreply3 = Strings.InStr(temp + 1, this.RTB_Temp.Text, ": ");
                 this.TB_HostName.Text = Strings.Mid(this.RTB_Temp.Text, temp + 1, instrreply3 - temp - 1);
             }
 
@@ -160,7 +160,7 @@ namespace PokerSlotsCardBRILEVIO
             // The credit reply is searched in the text read before "Register me!" was sent, so
             // only a reply already in the log is found; when none is there TB_Points keeps its
             // old value.
-            instrreply = Strings.InStr(temp, this.RTB_Temp.Text, "\n" + this.TB_HostName.Text + ": The pokermachine is programmed for free games! Click 'Free Game' to activate your Free-Game-Mode! Amount of credits you get: ");
+            instrreply = Strings.InStr(temp + 1, this.RTB_Temp.Text, "\n" + this.TB_HostName.Text + ": The pokermachine is programmed for free games! Click 'Free Game' to activate your Free-Game-Mode! Amount of credits you get: ");
             if (instrreply > 0)
             {
                 // 17 is the length of "credits you get: "; the credits run from there to the line feed.

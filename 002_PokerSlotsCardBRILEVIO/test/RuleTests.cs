@@ -60,6 +60,18 @@ namespace PokerSlotsCardBRILEVIO.Tests
         }
 
         [Fact]
+        public void RegisterTakesADealerLineThatOpensTheTranscript()
+        {
+            using (var card = ChatRoom.Open("Dealer: Your dealer is Dealer\r\n" + JobTests.Credits + "\r\n"))
+            {
+                card.Button_Register.PerformClick();
+                Assert.Equal("Dealer", card.TB_HostName.Text);
+                Assert.Equal("ESP to Dealer: Register me!", ChatRoom.Transcript().Last());
+                Assert.Equal("500", ChatRoom.Get<TextBox>(card, "TB_Points").Text.Trim());
+            }
+        }
+
+        [Fact]
         public void SpinsNeedAWholeTwentyFiveCharacterField()
         {
             using (var card = JobTests.Registered())
