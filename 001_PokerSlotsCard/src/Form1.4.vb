@@ -306,7 +306,8 @@ Partial Public Class Form1
         ' end.
         If RTB_Temp.TextLength > 5 Then
             TB_HostName.Text = ""
-            ' Every path inside this Do leaves the Sub, so it runs once.
+            ' Every path inside this Do leaves the Sub, or the Do when "Register me!" can't be
+            ' sent, so it runs once. The text is searched as if its last line ended in CR LF too.
             Do
                 instrreply = 0
                 instrreply2 = 1
@@ -324,7 +325,7 @@ Partial Public Class Form1
                     instrreply3 = temp
                     'find the start of the line
                     Do While instrreply3 < instrreply
-                        instrreply3 = InStr(temp + 1, RTB_Temp.Text, Chr(10))
+                        instrreply3 = InStr(temp + 1, RTB_Temp.Text & vbCrLf, Chr(10))
                         If instrreply3 < instrreply Then
                             temp = instrreply3 'end of the line before this
                         End If
@@ -343,7 +344,7 @@ Partial Public Class Form1
                     Button_Register.Enabled = True
                     Exit Sub
                 Else
-                    DapiESP(TB_HostName.Text, "Register me!", 5000)
+                    If Not DapiESP(TB_HostName.Text, "Register me!", 5000) Then Exit Do
                     ' The credit reply is searched in the text read before "Register me!" was
                     ' sent, so only a reply already in the log is found; when none is there
                     ' TB_Points keeps its old value.
@@ -353,7 +354,7 @@ Partial Public Class Form1
                         ' 17 is the length of "credits you get: "; the credits run from there to
                         ' the line feed, e.g. "credits you get: 500" then a line feed gives "500".
                         temp = temp + 17
-                        instrreply = InStr(temp, RTB_Temp.Text, Chr(10))
+                        instrreply = InStr(temp, RTB_Temp.Text & vbCrLf, Chr(10))
                         TB_Points.Text = Mid(RTB_Temp.Text, temp, instrreply - temp) 'should get credits
                     End If
                     'hide register button and show other buttons
@@ -589,9 +590,10 @@ Partial Public Class Form1
                 NormalSpins(Mid(RTB_Temp.Text, instrreply, instrreply2 - instrreply))
                 ' Credits start three characters after the colon that ends the cards field and
                 ' stop before the character ahead of the line feed, e.g. a colon at 100 and a line
-                ' feed at 110 give positions 103 to 108.
+                ' feed at 110 give positions 103 to 108. A last line is read as if it ended in
+                ' CR LF.
                 instrreply = instrreply2 + 3
-                instrreply2 = InStr(instrreply, RTB_Temp.Text, Chr(10))
+                instrreply2 = InStr(instrreply, RTB_Temp.Text & vbCrLf, Chr(10))
                 instrreply2 = instrreply2 - 1
                 TB_Points.Text = Mid(RTB_Temp.Text, instrreply, instrreply2 - instrreply)
                 StartButtons()
@@ -640,7 +642,7 @@ Partial Public Class Form1
             If instrreply2 - instrreply = 25 Then
                 NormalSpins(Mid(RTB_Temp.Text, instrreply, instrreply2 - instrreply))
                 instrreply = instrreply2 + 3
-                instrreply2 = InStr(instrreply, RTB_Temp.Text, Chr(10))
+                instrreply2 = InStr(instrreply, RTB_Temp.Text & vbCrLf, Chr(10))
                 instrreply2 = instrreply2 - 1
                 TB_Points.Text = Mid(RTB_Temp.Text, instrreply, instrreply2 - instrreply)
                 FinalButtons()

@@ -140,7 +140,8 @@ Partial Public Class Form1
     End Function
 
     Private Sub Button_SendHolds_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_SendHolds.Click
-        ' Disabled for the length of the send and turned back on only after HoldsButtons has run.
+        ' Disabled for the length of the send and turned back on only after HoldsButtons has run,
+        ' or after the timeout message when the send fails.
         Button_SendHolds.Enabled = False
 
         Dim Hold1 As Integer
@@ -156,9 +157,11 @@ Partial Public Class Form1
         If Label_Reel4.Text = "HOLD" Then Hold4 = 1 Else Hold4 = 0
         If Label_Reel5.Text = "HOLD" Then Hold5 = 1 Else Hold5 = 0
 
-        DapiESP(TB_HostName.Text, "I hold " & Hold1.ToString & "," & Hold2.ToString & "," & Hold3.ToString & "," & Hold4.ToString & "," & Hold5.ToString, 5000)
-
-        HoldsButtons()
+        If DapiESP(TB_HostName.Text, "I hold " & Hold1.ToString & "," & Hold2.ToString & "," & Hold3.ToString & "," & Hold4.ToString & "," & Hold5.ToString, 5000) Then
+            HoldsButtons()
+        Else
+            MsgBox("DapiTimeOut... Please try again")
+        End If
         Button_SendHolds.Enabled = True
     End Sub
 

@@ -60,6 +60,15 @@ Public Class JobTests
             Assert.False(card.Button_Register.Visible)
             Assert.Equal(Drawing.Color.Blue, card.Button_StartSpin.BackColor)
         End Using
+        ' A last line with no line feed after it is read to its end.
+        Using card = ChatRoom.Open(Room & Credits)
+            card.Button_Register.PerformClick()
+            Assert.Equal("500", card.TB_Points.Text)
+        End Using
+        Using card = ChatRoom.Open(Room & "Eve: Your dealer is Eve")
+            card.Button_Register.PerformClick()
+            Assert.Equal("Eve", card.TB_HostName.Text)
+        End Using
     End Sub
 
     <Fact>
@@ -76,6 +85,9 @@ Public Class JobTests
             Assert.Equal("2", card.PayOut11.Text)
             Assert.Equal(Drawing.Color.Blue, card.Button_SendHolds.BackColor)
             Assert.True(card.Button_SendHolds.Enabled)
+            File.AppendAllText(ChatRoom.Chat, First.Replace("$1490", "$1510"))
+            card.Button_StartSpin.PerformClick()
+            Assert.Equal("1510", card.TB_Points.Text)
         End Using
     End Sub
 
@@ -125,6 +137,9 @@ Public Class JobTests
             Assert.Equal("1600", card.TB_Points.Text)
             Assert.Equal(Drawing.Color.Blue, card.Button_StartSpin.BackColor)
             Assert.Equal("Send Holds", card.Button_SendHolds.Text)
+            File.AppendAllText(ChatRoom.Chat, Final.Replace("$1600", "$1610"))
+            card.Button_FinalSpin.PerformClick()
+            Assert.Equal("1610", card.TB_Points.Text)
         End Using
     End Sub
 

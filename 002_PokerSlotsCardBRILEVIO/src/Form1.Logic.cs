@@ -136,10 +136,11 @@ namespace PokerSlotsCardBRILEVIO
             if (instrreply > 0)
             {
                 int instrreply3 = temp;
-                // find the start of the line
+                // find the start of the line; the text is searched as if its last line ended in
+                // CR LF too
                 while (instrreply3 < instrreply)
                 {
-                    instrreply3 = Strings.InStr(temp + 1, this.RTB_Temp.Text, "\n");
+                    instrreply3 = Strings.InStr(temp + 1, this.RTB_Temp.Text + "\r\n", "\n");
                     if (instrreply3 < instrreply)
                         temp = instrreply3;
                 }
@@ -156,7 +157,12 @@ namespace PokerSlotsCardBRILEVIO
             }
             string avatar = this.TB_HostName.Text;
             string txt = "Register me!";
-            Form1.DapiESP(ref avatar, ref txt, 5000);
+            if (!Form1.DapiESP(ref avatar, ref txt, 5000))
+            {
+                Interaction.MsgBox("DapiTimeOut... Please try again");
+                this.Button_Register.Enabled = true;
+                return;
+            }
             // The credit reply is searched in the text read before "Register me!" was sent, so
             // only a reply already in the log is found; when none is there TB_Points keeps its
             // old value.
@@ -165,7 +171,7 @@ namespace PokerSlotsCardBRILEVIO
             {
                 // 17 is the length of "credits you get: "; the credits run from there to the line feed.
                 temp = Strings.InStr(instrreply, this.RTB_Temp.Text, "credits you get: ") + 17;
-                instrreply = Strings.InStr(temp, this.RTB_Temp.Text, "\n");
+                instrreply = Strings.InStr(temp, this.RTB_Temp.Text + "\r\n", "\n");
                 this._TB_Points.Text = Strings.Mid(this.RTB_Temp.Text, temp, instrreply - temp);
             }
             // hide register button and show other buttons
@@ -360,7 +366,7 @@ namespace PokerSlotsCardBRILEVIO
         /// Shows the reels and credits of the spin line found at instrreply2 (1: none found). The
         /// cards field between the colons must be exactly 25 characters; the credits start three
         /// characters after the colon that ends it and stop before the character ahead of the
-        /// line feed.
+        /// line feed. A last line is read as if it ended in CR LF.
         /// </summary>
         private bool ShowSpins(int instrreply2, string kind)
         {
@@ -373,7 +379,7 @@ namespace PokerSlotsCardBRILEVIO
                 return false;
             this.NormalSpins(Strings.Mid(this.RTB_Temp.Text, instrreply, instrreply2 - instrreply));
             instrreply = instrreply2 + 3;
-            instrreply2 = Strings.InStr(instrreply, this.RTB_Temp.Text, "\n") - 1;
+            instrreply2 = Strings.InStr(instrreply, this.RTB_Temp.Text + "\r\n", "\n") - 1;
             this._TB_Points.Text = Strings.Mid(this.RTB_Temp.Text, instrreply, instrreply2 - instrreply);
             return true;
         }
@@ -456,8 +462,10 @@ namespace PokerSlotsCardBRILEVIO
             string[] holds = Array.ConvertAll(this.HoldLabels(), hold => hold.Text == "HOLD" ? "1" : "0");
             string avatar = this.TB_HostName.Text;
             string txt = "I hold " + string.Join(",", holds);
-            Form1.DapiESP(ref avatar, ref txt, 5000);
-            this.HoldsButtons();
+            if (Form1.DapiESP(ref avatar, ref txt, 5000))
+                this.HoldsButtons();
+            else
+                Interaction.MsgBox("DapiTimeOut... Please try again");
             this.Button_SendHolds.Enabled = true;
         }
 

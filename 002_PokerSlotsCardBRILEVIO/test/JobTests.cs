@@ -1,4 +1,5 @@
 using System.Drawing;
+using System.IO;
 using System.Linq;
 using System.Reflection;
 using System.Windows.Forms;
@@ -54,6 +55,17 @@ namespace PokerSlotsCardBRILEVIO.Tests
                 Assert.False(card.Button_Register.Visible);
                 Assert.Equal(Color.Blue, card.Button_StartSpin.BackColor);
             }
+            // A last line with no line feed after it is read to its end.
+            using (var card = ChatRoom.Open(Room + Credits))
+            {
+                card.Button_Register.PerformClick();
+                Assert.Equal("500", ChatRoom.Get<TextBox>(card, "TB_Points").Text);
+            }
+            using (var card = ChatRoom.Open(Room + "Eve: Your dealer is Eve"))
+            {
+                card.Button_Register.PerformClick();
+                Assert.Equal("Eve", card.TB_HostName.Text);
+            }
         }
 
         [Fact]
@@ -71,6 +83,9 @@ namespace PokerSlotsCardBRILEVIO.Tests
                 Assert.Equal("2", ChatRoom.Get<Label>(card, "PayOut11").Text);
                 Assert.Equal(Color.Blue, card.Button_SendHolds.BackColor);
                 Assert.True(card.Button_SendHolds.Enabled);
+                File.AppendAllText(ChatRoom.Chat, First.Replace("$1490", "$1510"));
+                card.Button_StartSpin.PerformClick();
+                Assert.Equal("1510", ChatRoom.Get<TextBox>(card, "TB_Points").Text);
             }
         }
 
