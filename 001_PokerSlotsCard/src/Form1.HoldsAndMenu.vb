@@ -57,13 +57,13 @@ Partial Public Class Form1
         Label2click()
     End Sub
     Private Sub Label_Reel3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label_Reel3.Click
-        Labe3click()
+        Label3click()
     End Sub
     Private Sub Reel4_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Reel4.Click
-        Labe4click()
+        Label4click()
     End Sub
     Private Sub Reel5_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Reel5.Click
-        Labe5click()
+        Label5click()
     End Sub
     Private Sub Label1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label1.Click
         Label1click()
@@ -72,13 +72,13 @@ Partial Public Class Form1
         Label2click()
     End Sub
     Private Sub Label3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label3.Click
-        Labe3click()
+        Label3click()
     End Sub
     Private Sub Label4_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label4.Click
-        Labe4click()
+        Label4click()
     End Sub
     Private Sub Label5_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label5.Click
-        Labe5click()
+        Label5click()
     End Sub
 
     Private Sub Reel1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Reel1.Click
@@ -88,13 +88,13 @@ Partial Public Class Form1
         Label2click()
     End Sub
     Private Sub Reel3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Reel3.Click
-        Labe3click()
+        Label3click()
     End Sub
     Private Sub Label_Reel4_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label_Reel4.Click
-        Labe4click()
+        Label4click()
     End Sub
     Private Sub Label_Reel5_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label_Reel5.Click
-        Labe5click()
+        Label5click()
     End Sub
 
     ''' <summary>
@@ -117,21 +117,21 @@ Partial Public Class Form1
         End If
     End Function
 
-    Public Function Labe3click()
+    Public Function Label3click()
         If Label_Reel3.Text = "HOLD" Or FirstSpin = False Then
             Label_Reel3.Text = "" : Label_Reel3.BackColor = Color.WhiteSmoke : Label_Reel3.ForeColor = Color.Black
         Else
             Label_Reel3.Text = "HOLD" : Label_Reel3.BackColor = Color.Black : Label_Reel3.ForeColor = Color.WhiteSmoke
         End If
     End Function
-    Public Function Labe4click()
+    Public Function Label4click()
         If Label_Reel4.Text = "HOLD" Or FirstSpin = False Then
             Label_Reel4.Text = "" : Label_Reel4.BackColor = Color.WhiteSmoke : Label_Reel4.ForeColor = Color.Black
         Else
             Label_Reel4.Text = "HOLD" : Label_Reel4.BackColor = Color.Black : Label_Reel4.ForeColor = Color.WhiteSmoke
         End If
     End Function
-    Public Function Labe5click()
+    Public Function Label5click()
         If Label_Reel5.Text = "HOLD" Or FirstSpin = False Then
             Label_Reel5.Text = "" : Label_Reel5.BackColor = Color.WhiteSmoke : Label_Reel5.ForeColor = Color.Black
         Else
