@@ -178,25 +178,15 @@ Partial Public Class Form1
         ' The buffer and its length, 32678 characters, are passed together.
         Dim DapiLabels = New String(Chr(0), 32678)
         Dim Info As String
-        Info = DapiGetVZWindowList(CStr(DapiLabels), Len(DapiLabels), 1000)
-        Dim one As String
+        Info = DapiGetVZWindowList(DapiLabels, Len(DapiLabels), 1000)
         ' The list is read as fixed slots of 8 characters, each 9 apart: slot n starts at 1 + 9 ×
         ' (n - 1), so the fifth starts at 37. Mid returns "" past the end, so a short list leaves
         ' the later slots empty.
-        one = Mid(Info, 1, 8)
-        TextBox11.Text = one
-        Dim two As String
-        two = Mid(Info, 10, 8)
-        TextBox12.Text = two
-        Dim three As String
-        three = Mid(Info, 19, 8)
-        TextBox13.Text = three
-        Dim four As String
-        four = Mid(Info, 28, 8)
-        TextBox14.Text = four
-        Dim five As String
-        five = Mid(Info, 37, 8)
-        TextBox15.Text = five
+        TextBox11.Text = Mid(Info, 1, 8)
+        TextBox12.Text = Mid(Info, 10, 8)
+        TextBox13.Text = Mid(Info, 19, 8)
+        TextBox14.Text = Mid(Info, 28, 8)
+        TextBox15.Text = Mid(Info, 37, 8)
 
         ' Selects window 0 before the buttons are re-enabled, so each refresh drops the earlier
         ' choice.
@@ -280,7 +270,6 @@ Partial Public Class Form1
         Dim instrreply2 As Integer
         Dim instrreply3 As Integer
         Dim temp As Integer
-        Dim foundnametree As Boolean
 
         If DapiIsVZThere() = False Then
             MsgBox("VZones is not running")
@@ -293,15 +282,10 @@ Partial Public Class Form1
         instrreply2 = 1
         instrreply3 = 1
         temp = 1
-        foundnametree = False
-
 
         ' The chat text is read once with a 1500 ms timeout; everything below searches this copy
         ' only.
-        RTB_Temp.Text = DapiGetText(CStr(DapiLabels2), Len(DapiLabels2), 1500)
-        instrreply = 1
-        instrreply2 = 2
-        instrreply3 = 3
+        RTB_Temp.Text = DapiGetText(DapiLabels2, Len(DapiLabels2), 1500)
         ' Five characters or fewer is treated as a timeout and falls through to the message at the
         ' end.
         If RTB_Temp.TextLength > 5 Then
@@ -316,7 +300,6 @@ Partial Public Class Form1
                 Do While instrreply2 > 0
                     instrreply2 = InStr(instrreply + 1, RTB_Temp.Text, ": Your dealer is ") 'finds the host's dealer line
                     If instrreply2 > 0 Then
-                        foundnametree = False
                         temp = instrreply
                         instrreply = instrreply2
                     End If
@@ -465,7 +448,7 @@ Partial Public Class Form1
         'clear last spins
         Dim DapiLabels As String = New String(Chr(0), 32678)
         ' 5000 ms timeout; StartSpins searches only this copy.
-        RTB_Temp.Text = DapiGetText(CStr(DapiLabels), Len(DapiLabels), 5000)
+        RTB_Temp.Text = DapiGetText(DapiLabels, Len(DapiLabels), 5000)
         StartSpins()
         Button_StartSpin.Enabled = True
     End Sub
@@ -663,7 +646,7 @@ Partial Public Class Form1
         RTB_Temp.Clear()
         'clear last spins
         Dim DapiLabels As String = New String(Chr(0), 32678)
-        RTB_Temp.Text = DapiGetText(CStr(DapiLabels), Len(DapiLabels), 5000)
+        RTB_Temp.Text = DapiGetText(DapiLabels, Len(DapiLabels), 5000)
         FinalSpins()
         Button_FinalSpin.Enabled = True
     End Sub
