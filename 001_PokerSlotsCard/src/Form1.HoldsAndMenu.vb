@@ -1,9 +1,7 @@
-Imports System.Net.Sockets
-Imports System.Threading
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-#Region " Windows Forms Designer "
+#Region "Normal Spins"
 
     ''' <summary>
     ''' Reads five two-character reel numbers at fixed 1-based positions, one every five characters.
